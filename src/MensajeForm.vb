@@ -1,0 +1,3 @@
+Public Class MensajeForm
+
+End Class
