@@ -49,17 +49,13 @@ Public Class Principal
                 MensajeForm.Location = New Point(ubx, uby)
             End If
             If ub2.Checked = True Then
-                Dim Rx As New Random
                 ' PX / 2 is floating-point division, and assigning it to Integer rounds half to
                 ' even, e.g. 501 / 2 = 250.5 gives 250.
-                Dim kx As Integer = PX / 2
-                Dim ky As Integer = PY / 2
-                ubx = kx
-                uby = ky
+                ubx = PX / 2
+                uby = PY / 2
                 MensajeForm.Location = New Point(ubx, uby)
             End If
             If ub3.Checked = True Then
-                Dim Rx As New Random
                 ubx = PX
                 uby = PY - 30
                 MensajeForm.Location = New Point(ubx, uby)
