@@ -94,7 +94,7 @@ Public Class Principal
     End Sub
 
 
-    Private Sub EditarBtn_Click(sender As Object, e As EventArgs) Handles EditFuenteBtn.Click
+    Private Sub EditFuenteBtn_Click(sender As Object, e As EventArgs) Handles EditFuenteBtn.Click
         ConfText.Color = ConfColor.Color
         ConfText.ShowDialog()
     End Sub
