@@ -35,7 +35,7 @@ Partial Class Principal
         Me.NuevaFrase = New System.Windows.Forms.TextBox()
         Me.FraseAgregarBtn = New System.Windows.Forms.Button()
         Me.FraseDelBtn = New System.Windows.Forms.Button()
-        Me.ProgramasListBox = New System.Windows.Forms.ListBox()
+        Me.FrasesListBox = New System.Windows.Forms.ListBox()
         Me.Activo = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.EditColorBtn = New System.Windows.Forms.Button()
@@ -135,7 +135,7 @@ Partial Class Principal
         Me.GroupBox3.Controls.Add(Me.NuevaFrase)
         Me.GroupBox3.Controls.Add(Me.FraseAgregarBtn)
         Me.GroupBox3.Controls.Add(Me.FraseDelBtn)
-        Me.GroupBox3.Controls.Add(Me.ProgramasListBox)
+        Me.GroupBox3.Controls.Add(Me.FrasesListBox)
         Me.GroupBox3.Location = New System.Drawing.Point(12, 74)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(560, 191)
@@ -168,13 +168,13 @@ Partial Class Principal
         Me.FraseDelBtn.Text = "Eliminar"
         Me.FraseDelBtn.UseVisualStyleBackColor = True
         '
-        'ProgramasListBox
+        'FrasesListBox
         '
-        Me.ProgramasListBox.FormattingEnabled = True
-        Me.ProgramasListBox.Location = New System.Drawing.Point(6, 19)
-        Me.ProgramasListBox.Name = "ProgramasListBox"
-        Me.ProgramasListBox.Size = New System.Drawing.Size(548, 134)
-        Me.ProgramasListBox.TabIndex = 0
+        Me.FrasesListBox.FormattingEnabled = True
+        Me.FrasesListBox.Location = New System.Drawing.Point(6, 19)
+        Me.FrasesListBox.Name = "FrasesListBox"
+        Me.FrasesListBox.Size = New System.Drawing.Size(548, 134)
+        Me.FrasesListBox.TabIndex = 0
         '
         'Activo
         '
@@ -381,7 +381,7 @@ Partial Class Principal
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents Web As System.Windows.Forms.LinkLabel
     Friend WithEvents Tray As System.Windows.Forms.NotifyIcon
-    Friend WithEvents ProgramasListBox As System.Windows.Forms.ListBox
+    Friend WithEvents FrasesListBox As System.Windows.Forms.ListBox
     Friend WithEvents NuevaFrase As System.Windows.Forms.TextBox
     Friend WithEvents FraseAgregarBtn As System.Windows.Forms.Button
     Friend WithEvents FraseDelBtn As System.Windows.Forms.Button

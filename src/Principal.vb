@@ -12,7 +12,7 @@ Public Class Principal
 
     Private Sub IniciarBtn_Click(sender As Object, e As EventArgs) Handles IniciarBtn.Click
         IniciarBtn.Enabled = False
-        ProgramasListBox.Enabled = False
+        FrasesListBox.Enabled = False
         DetenerBtn.Enabled = True
         EditFuenteBtn.Enabled = False
         EditColorBtn.Enabled = False
@@ -27,12 +27,12 @@ Public Class Principal
     ''' Tem is in seconds, e.g. 2 gives 2000 ms between phrases.
     ''' </summary>
     Private Sub Activo_Tick(sender As Object, e As EventArgs) Handles Activo.Tick
-        msmx = ProgramasListBox.Items.Count
+        msmx = FrasesListBox.Items.Count
         MensajeForm.MensajeTexto.Text = ""
         If msmx > 0 Then
             Tiempo.Interval = Dura.Value
             Activo.Interval = Tem.Value * 1000
-            MensajeForm.MensajeTexto.Text = ProgramasListBox.Items(msac).ToString()
+            MensajeForm.MensajeTexto.Text = FrasesListBox.Items(msac).ToString()
             MensajeForm.MensajeTexto.Font = ConfText.Font
             MensajeForm.MensajeTexto.ForeColor = ConfColor.Color
             Dim PX As Integer = Screen.PrimaryScreen.Bounds.Width - MensajeForm.MensajeTexto.Size.Width
@@ -72,7 +72,7 @@ Public Class Principal
     
     Private Sub DetenerBtn_Click(sender As Object, e As EventArgs) Handles DetenerBtn.Click
         IniciarBtn.Enabled = True
-        ProgramasListBox.Enabled = True
+        FrasesListBox.Enabled = True
         DetenerBtn.Enabled = False
         EditFuenteBtn.Enabled = True
         EditColorBtn.Enabled = True
@@ -86,9 +86,9 @@ Public Class Principal
         Try
             ' Phrases are read one per line from this file. A missing or unreadable file leaves
             ' the list empty.
-            ProgramasListBox.Items.AddRange(IO.File.ReadAllLines(Application.StartupPath & "\utils.dll"))
+            FrasesListBox.Items.AddRange(IO.File.ReadAllLines(Application.StartupPath & "\utils.dll"))
             ' Remove drops only the first blank line.
-            ProgramasListBox.Items.Remove("")
+            FrasesListBox.Items.Remove("")
         Catch ex As Exception
         End Try
     End Sub
@@ -122,18 +122,18 @@ Public Class Principal
 
     Private Sub FraseAgregarBtn_Click(sender As Object, e As EventArgs) Handles FraseAgregarBtn.Click
         If NuevaFrase.Text <> "" Then
-            ProgramasListBox.Items.Add(NuevaFrase.Text)
+            FrasesListBox.Items.Add(NuevaFrase.Text)
             NuevaFrase.Text = ""
-            ProgramasListBox.Refresh()
-            ProgramasListBox.SelectedIndex = (ProgramasListBox.Items.Count - 1)
+            FrasesListBox.Refresh()
+            FrasesListBox.SelectedIndex = (FrasesListBox.Items.Count - 1)
         End If
     End Sub
 
     Private Sub FraseDelBtn_Click(sender As Object, e As EventArgs) Handles FraseDelBtn.Click
-        If ProgramasListBox.SelectedItem <> "" Then
-            ProgramasListBox.Items.Remove(ProgramasListBox.SelectedItem)
-            ProgramasListBox.Refresh()
-            ProgramasListBox.SelectedIndex = (ProgramasListBox.Items.Count - 1)
+        If FrasesListBox.SelectedItem <> "" Then
+            FrasesListBox.Items.Remove(FrasesListBox.SelectedItem)
+            FrasesListBox.Refresh()
+            FrasesListBox.SelectedIndex = (FrasesListBox.Items.Count - 1)
         End If
     End Sub
 
@@ -142,7 +142,7 @@ Public Class Principal
             ' False overwrites the file, and any write error is ignored so that closing still goes
             ' ahead.
             Dim Writer As New System.IO.StreamWriter(Application.StartupPath & "\utils.dll", False)
-            For Each Item As String In ProgramasListBox.Items
+            For Each Item As String In FrasesListBox.Items
                 Writer.WriteLine(Item)
             Next
             Writer.Flush()

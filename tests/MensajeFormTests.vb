@@ -7,7 +7,7 @@ Public Class MensajeFormTests
     Public Sub Iniciar_MuestraLasFrasesPorTurnoYVuelveALaPrimera()
         Dim p = Abrir("uno", "dos")
         p.IniciarBtn.PerformClick()
-        Assert.False(p.IniciarBtn.Enabled OrElse p.ProgramasListBox.Enabled OrElse p.EditFuenteBtn.Enabled OrElse p.EditColorBtn.Enabled)
+        Assert.False(p.IniciarBtn.Enabled OrElse p.FrasesListBox.Enabled OrElse p.EditFuenteBtn.Enabled OrElse p.EditColorBtn.Enabled)
         Assert.True(p.DetenerBtn.Enabled)
         For Each frase In {"uno", "dos", "uno"}
             Assert.True(Esperar(Function() Mensaje.Visible))
@@ -48,7 +48,7 @@ Public Class MensajeFormTests
         p.DetenerBtn.PerformClick()
         Assert.False(Mensaje.Visible)
         Assert.False(p.Activo.Enabled OrElse p.Tiempo.Enabled OrElse p.DetenerBtn.Enabled)
-        Assert.True(p.IniciarBtn.Enabled AndAlso p.ProgramasListBox.Enabled AndAlso p.EditFuenteBtn.Enabled AndAlso p.EditColorBtn.Enabled)
+        Assert.True(p.IniciarBtn.Enabled AndAlso p.FrasesListBox.Enabled AndAlso p.EditFuenteBtn.Enabled AndAlso p.EditColorBtn.Enabled)
         p.ConfText.Font = New Font(FontFamily.GenericSerif, 24)
         p.ConfColor.Color = Color.Blue
         p.IniciarBtn.PerformClick()

@@ -40,9 +40,9 @@ Public Class PrincipalTests
 
     <Fact>
     Public Sub Cargar_LeeUtilsDllSinLaPrimeraLineaEnBlanco()
-        Assert.Equal({"uno", "dos", ""}, Abrir("uno", "", "dos", "").ProgramasListBox.Items.Cast(Of String)())
+        Assert.Equal({"uno", "dos", ""}, Abrir("uno", "", "dos", "").FrasesListBox.Items.Cast(Of String)())
         Ventana.Dispose()
-        Assert.Empty(Abrir().ProgramasListBox.Items)
+        Assert.Empty(Abrir().FrasesListBox.Items)
     End Sub
 
     <Fact>
@@ -50,27 +50,27 @@ Public Class PrincipalTests
         Dim p = Abrir("uno")
         p.NuevaFrase.Text = "dos"
         p.FraseAgregarBtn.PerformClick()
-        Assert.Equal({"uno", "dos"}, p.ProgramasListBox.Items.Cast(Of String)())
+        Assert.Equal({"uno", "dos"}, p.FrasesListBox.Items.Cast(Of String)())
         Assert.Equal("", p.NuevaFrase.Text)
-        Assert.Equal(1, p.ProgramasListBox.SelectedIndex)
+        Assert.Equal(1, p.FrasesListBox.SelectedIndex)
         p.FraseAgregarBtn.PerformClick()
-        Assert.Equal(2, p.ProgramasListBox.Items.Count)
+        Assert.Equal(2, p.FrasesListBox.Items.Count)
     End Sub
 
     <Fact>
     Public Sub Eliminar_QuitaLaSeleccionadaYNadaSinSeleccion()
         Dim p = Abrir("uno", "dos", "tres")
         p.FraseDelBtn.PerformClick()
-        Assert.Equal(3, p.ProgramasListBox.Items.Count)
-        p.ProgramasListBox.SelectedIndex = 0
+        Assert.Equal(3, p.FrasesListBox.Items.Count)
+        p.FrasesListBox.SelectedIndex = 0
         p.FraseDelBtn.PerformClick()
-        Assert.Equal({"dos", "tres"}, p.ProgramasListBox.Items.Cast(Of String)())
+        Assert.Equal({"dos", "tres"}, p.FrasesListBox.Items.Cast(Of String)())
     End Sub
 
     <Fact>
     Public Sub Cerrar_EscribeLaListaEnUtilsDll()
         Dim p = Abrir("uno")
-        p.ProgramasListBox.Items.Add("dos")
+        p.FrasesListBox.Items.Add("dos")
         p.Close()
         Assert.Equal({"uno", "dos"}, IO.File.ReadAllLines(Frases))
     End Sub
