@@ -1,7 +1,7 @@
 Public Class Principal
 
-    Dim msac As Integer = 0
-    Dim msmx As Integer = 0
+    Dim mensajeActual As Integer = 0
+    Dim totalMensajes As Integer = 0
 
     Private Sub Tiempo_Tick(sender As Object, e As EventArgs) Handles Tiempo.Tick
         ' Tiempo is one-shot: each phrase shows for Dura milliseconds (100 to 2000), then this
@@ -17,7 +17,7 @@ Public Class Principal
         EditFuenteBtn.Enabled = False
         EditColorBtn.Enabled = False
         ' Each session starts again from the first phrase.
-        msac = 0
+        mensajeActual = 0
         Activo.Enabled = True
 
     End Sub
@@ -27,12 +27,12 @@ Public Class Principal
     ''' Tem is in seconds, e.g. 2 gives 2000 ms between phrases.
     ''' </summary>
     Private Sub Activo_Tick(sender As Object, e As EventArgs) Handles Activo.Tick
-        msmx = FrasesListBox.Items.Count
+        totalMensajes = FrasesListBox.Items.Count
         MensajeForm.MensajeTexto.Text = ""
-        If msmx > 0 Then
+        If totalMensajes > 0 Then
             Tiempo.Interval = Dura.Value
             Activo.Interval = Tem.Value * 1000
-            MensajeForm.MensajeTexto.Text = FrasesListBox.Items(msac).ToString()
+            MensajeForm.MensajeTexto.Text = FrasesListBox.Items(mensajeActual).ToString()
             MensajeForm.MensajeTexto.Font = ConfText.Font
             MensajeForm.MensajeTexto.ForeColor = ConfColor.Color
             Dim PX As Integer = Screen.PrimaryScreen.Bounds.Width - MensajeForm.MensajeTexto.Size.Width
@@ -65,7 +65,7 @@ Public Class Principal
             MensajeForm.Show()
             ' The index wraps to 0 after the last phrase, so the list repeats until Detener is
             ' pressed.
-            If msac >= (msmx - 1) Then msac = 0 Else msac = (msac + 1)
+            If mensajeActual >= (totalMensajes - 1) Then mensajeActual = 0 Else mensajeActual = (mensajeActual + 1)
         End If
     End Sub
 
